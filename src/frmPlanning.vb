@@ -26,6 +26,9 @@ Public Class frmPlanning
     Private Sub btnUpdateAmounts_Click(sender As Object, e As EventArgs) Handles btnUpdateAmounts.Click
         Dim dblSum As Double
 
+        ' An update that stops at a bad value leaves saving off.
+        btnSaveAndExit.Enabled = False
+
         inputValidation(txtIncome.Text, "income")
 
         If blnValidation = False Then

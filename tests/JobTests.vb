@@ -176,7 +176,7 @@ Public Class JobTests
         Assert.True(main.IsDisposed)
     End Sub
 
-    'The last field is the bad one, so the flag that the first three set must have been cleared
+    'After a balanced update, food changes and the last field is bad: the flag that the first three set must have been cleared, and saving stops
     <Theory>
     <InlineData("", "Please input a value for the shelter!")>
     <InlineData("abc", "Please input a numerical value for the shelter!")>
@@ -184,15 +184,19 @@ Public Class JobTests
     Public Sub PlanningStopsAtABadValue(shelter As String, message As String)
         Dim canSave = True
         Answer(AddressOf main.mnuFunctionsPlanning.PerformClick,
-               Sub(f) Plan(DirectCast(f, frmPlanning), "100", "50", "50", shelter),
+               Sub(f)
+                   Plan(DirectCast(f, frmPlanning), "100", "50", "20", "30")
+                   Plan(DirectCast(f, frmPlanning), "100", "60", "20", shelter)
+               End Sub,
                AddressOf CloseError,
                Sub(f)
                    canSave = DirectCast(f, frmPlanning).btnSaveAndExit.Enabled
+                   DirectCast(f, frmPlanning).btnSaveAndExit.PerformClick()
                    f.Close()
                End Sub)
         Assert.Equal({"Input Error: " & message}, errors)
         Assert.False(canSave)
-        Assert.Equal(0.0, dblPlanShelter)
+        Assert.Equal(30.0, dblPlanShelter)
         AssertShown(0, 0, 0)
     End Sub
 
