@@ -36,7 +36,7 @@ Partial Class frmMain
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.mnuFunctions = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuFunctionsPlanning = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mnuFuncitonsTransactions = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuFunctionsTransactions = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuExit = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuFunctionsResetAll = New System.Windows.Forms.ToolStripMenuItem()
         Me.GroupBox1.SuspendLayout()
@@ -157,7 +157,7 @@ Partial Class frmMain
         '
         'mnuFunctions
         '
-        Me.mnuFunctions.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFunctionsPlanning, Me.mnuFuncitonsTransactions, Me.mnuFunctionsResetAll})
+        Me.mnuFunctions.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuFunctionsPlanning, Me.mnuFunctionsTransactions, Me.mnuFunctionsResetAll})
         Me.mnuFunctions.Name = "mnuFunctions"
         Me.mnuFunctions.Size = New System.Drawing.Size(71, 20)
         Me.mnuFunctions.Text = "&Functions"
@@ -168,11 +168,11 @@ Partial Class frmMain
         Me.mnuFunctionsPlanning.Size = New System.Drawing.Size(180, 22)
         Me.mnuFunctionsPlanning.Text = "&Planning"
         '
-        'mnuFuncitonsTransactions
+        'mnuFunctionsTransactions
         '
-        Me.mnuFuncitonsTransactions.Name = "mnuFuncitonsTransactions"
-        Me.mnuFuncitonsTransactions.Size = New System.Drawing.Size(180, 22)
-        Me.mnuFuncitonsTransactions.Text = "&Transactions"
+        Me.mnuFunctionsTransactions.Name = "mnuFunctionsTransactions"
+        Me.mnuFunctionsTransactions.Size = New System.Drawing.Size(180, 22)
+        Me.mnuFunctionsTransactions.Text = "&Transactions"
         '
         'mnuExit
         '
@@ -224,7 +224,7 @@ Partial Class frmMain
     Friend WithEvents MenuStrip1 As MenuStrip
     Friend WithEvents mnuFunctions As ToolStripMenuItem
     Friend WithEvents mnuFunctionsPlanning As ToolStripMenuItem
-    Friend WithEvents mnuFuncitonsTransactions As ToolStripMenuItem
+    Friend WithEvents mnuFunctionsTransactions As ToolStripMenuItem
     Friend WithEvents mnuExit As ToolStripMenuItem
     Friend WithEvents mnuFunctionsResetAll As ToolStripMenuItem
 End Class

@@ -24,7 +24,7 @@ Public Class frmMain
         lblTotalFunds.Text = dblTotalFunds.ToString("C")
     End Sub
 
-    Private Sub mnuFuncitonsTransactions_Click(sender As Object, e As EventArgs) Handles mnuFuncitonsTransactions.Click
+    Private Sub mnuFunctionsTransactions_Click(sender As Object, e As EventArgs) Handles mnuFunctionsTransactions.Click
         Dim transactionsForm = New frmTransactions
         ' As with planning, the totals are read only after this modal dialog returns.
         transactionsForm.ShowDialog()

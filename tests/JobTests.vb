@@ -145,15 +145,15 @@ Public Class JobTests
 
     <Fact>
     Public Sub TransactionsRecordIncomeAndExpenseAgainstTheCategoryPicked()
-        Answer(AddressOf main.mnuFuncitonsTransactions.PerformClick,
+        Answer(AddressOf main.mnuFunctionsTransactions.PerformClick,
                Transaction("Clothing", "40", Function(t) t.btnEnterIncome))
         AssertShown(0, 40, 0)
 
-        Answer(AddressOf main.mnuFuncitonsTransactions.PerformClick,
+        Answer(AddressOf main.mnuFunctionsTransactions.PerformClick,
                Transaction("Shelter", "15", Function(t) t.btnRecordExpense))
         AssertShown(0, 40, -15)
 
-        Answer(AddressOf main.mnuFuncitonsTransactions.PerformClick,
+        Answer(AddressOf main.mnuFunctionsTransactions.PerformClick,
                Transaction("Food", "99", Function(t) t.btnClose))
         AssertShown(0, 40, -15)
         Assert.Empty(errors)
@@ -220,10 +220,10 @@ Public Class JobTests
     <InlineData("-5", "Food", "Please input a non-negative value for the Amount!")>
     <InlineData("5", Nothing, "Please select a category")>
     Public Sub TransactionsStopAtABadEntry(amount As String, category As String, message As String)
-        Answer(AddressOf main.mnuFuncitonsTransactions.PerformClick,
+        Answer(AddressOf main.mnuFunctionsTransactions.PerformClick,
                Transaction("Food", "0", Function(t) t.btnRecordExpense))
         Assert.Empty(errors)
-        Answer(AddressOf main.mnuFuncitonsTransactions.PerformClick,
+        Answer(AddressOf main.mnuFunctionsTransactions.PerformClick,
                Transaction(category, amount, Function(t) t.btnRecordExpense),
                AddressOf CloseError,
                Sub(f) DirectCast(f, frmTransactions).btnEnterIncome.PerformClick(),
