@@ -96,7 +96,6 @@ Public Class frmPlanning
         If dblPlanUnplannedFunds <> 0 Then
 
             DisplayError("Please make unplanned funds equal to zero.")
-            btnSaveAndExit.Enabled = False
 
         ElseIf dblPlanUnplannedFunds = 0 Then
 
